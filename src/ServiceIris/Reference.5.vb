@@ -417,4 +417,68 @@ Namespace ServiceIris
         <System.Runtime.Serialization.EnumMemberAttribute()>  _
         Min30 = 30
     End Enum
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
+     System.Runtime.Serialization.DataContractAttribute(Name:="Accessibilite", [Namespace]:="http://irisreservation.ca/services/iris/Accessibilite")>  _
+    Public Enum Accessibilite
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        Aucune = 0
+    End Enum
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
+     System.Runtime.Serialization.DataContractAttribute(Name:="TypeConnexion", [Namespace]:="http://irisreservation.ca/services/iris/TypeConnexion")>  _
+    Public Enum TypeConnexion
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        Aucun = 0
+    End Enum
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
+     System.Runtime.Serialization.DataContractAttribute(Name:="TypePositionInstance", [Namespace]:="http://irisreservation.ca/services/iris/TypePositionInstance")>  _
+    Public Enum TypePositionInstance
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        Aucun = 0
+    End Enum
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
+     System.Runtime.Serialization.DataContractAttribute(Name:="TypeFin", [Namespace]:="http://irisreservation.ca/services/iris/TypeFin")>  _
+    Public Enum TypeFin
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        Aucun = 0
+    End Enum
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
+     System.Runtime.Serialization.DataContractAttribute(Name:="TypeFrequence", [Namespace]:="http://irisreservation.ca/services/iris/TypeFrequence")>  _
+    Public Enum TypeFrequence
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        Aucun = 0
+    End Enum
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
+     System.Runtime.Serialization.DataContractAttribute(Name:="Direction", [Namespace]:="http://irisreservation.ca/services/iris/Direction")>  _
+    Public Enum Direction
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        Aucune = 0
+    End Enum
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
+     System.Runtime.Serialization.DataContractAttribute(Name:="TypeSysteme", [Namespace]:="http://irisreservation.ca/services/iris/TypeSysteme")>  _
+    Public Enum TypeSysteme
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        Aucun = 0
+    End Enum
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
+     System.Runtime.Serialization.DataContractAttribute(Name:="DomaineActiveDirectory", [Namespace]:="http://irisreservation.ca/services/iris/DomaineActiveDirectory")>  _
+    Public Enum DomaineActiveDirectory
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        Aucun = 0
+    End Enum
 End Namespace

@@ -20,6 +20,7 @@ Public Class ModulePrincipal
             _accesServiceIris = New AccesServiceIris
             AjoutReservationIris()
             ObtenirReservationsPourSysteme()
+            AlimenterBaseDonnees(Date.UtcNow.AddHours(-1), Date.UtcNow.AddHours(3))
 
         Catch ex As FaultException(Of ServiceIris.IrisException)
             Dim Fault As FaultException(Of ServiceIris.IrisException) = ex
@@ -154,7 +155,7 @@ Public Class ModulePrincipal
 
         ' Each empty stage leaves the list empty and skips the later service calls.
         If listeInstallation.Any Then
-            Dim listeInstallationMcGill As List(Of ServiceIris.Installation) = ObtenirListeInstallationPourRuis(listeInstallation, IdentifiantRuisMontreal)
+            Dim listeInstallationMcGill As List(Of ServiceIris.Installation) = ObtenirListeInstallationPourRuis(listeInstallation, IdentifiantRuisMcGill)
 
             If listeInstallationMcGill.Any() Then
                 Dim listeSystemeCorrespondant = ObtenirListeSystemeSelonListeInstallation(listeInstallationMcGill)

@@ -4,15 +4,18 @@
 
 ''' <summary>
 ''' The part of the service contract that the program calls. Names and namespace are those of
-''' ServiceIris.IServiceIris, so the actions, the messages and the fault actions are the same.
+''' ServiceIris.IServiceIris, so the actions and the messages are the same; the fault actions are
+''' written out, as Mono's default for them differs from the client's.
 ''' </summary>
 <ServiceContract(Name:="IServiceIris", [Namespace]:="http://irisreservation.ca/services/iris/")>
 Public Interface IServiceIris
 
-    <OperationContract, FaultContract(GetType(ServiceIris.IrisException), Name:="IrisException", [Namespace]:=ServiceIrisStandIn.EspaceNomsExceptions)>
+    <OperationContract, FaultContract(GetType(ServiceIris.IrisException), Action:="http://irisreservation.ca/services/iris/IServiceIris/AjouterIrisExceptionFault",
+                                      Name:="IrisException", [Namespace]:=ServiceIrisStandIn.EspaceNomsExceptions)>
     Function Ajouter(reservation As ServiceIris.Reservation, fuseauHoraire As ServiceIris.FuseauHoraire) As ServiceIris.Reservation()
 
-    <OperationContract, FaultContract(GetType(ServiceIris.IrisException), Name:="IrisException", [Namespace]:=ServiceIrisStandIn.EspaceNomsExceptions)>
+    <OperationContract, FaultContract(GetType(ServiceIris.IrisException), Action:="http://irisreservation.ca/services/iris/IServiceIris/ObtenirReservationsPourSystemesIrisExceptionFault",
+                                      Name:="IrisException", [Namespace]:=ServiceIrisStandIn.EspaceNomsExceptions)>
     Function ObtenirReservationsPourSystemes(identifiantsSysteme() As String, dateDebut As Date, dateFin As Date) As ServiceIris.Reservation()
 
     <OperationContract>

@@ -23,20 +23,15 @@ Public Class ModulePrincipal
             AlimenterBaseDonnees(Date.UtcNow.AddHours(-1), Date.UtcNow.AddHours(3))
 
         Catch ex As FaultException(Of ServiceIris.IrisException)
-            Dim Fault As FaultException(Of ServiceIris.IrisException) = ex
-            Console.WriteLine("Code:" & Fault.Detail.Code)
-            Console.WriteLine("Message:" & Fault.Detail.Message)
+            Console.WriteLine("Code:" & ex.Detail.Code)
+            Console.WriteLine("Message:" & ex.Detail.Message)
 
         Catch ex As FaultException(Of ServiceIris.SystemeIrisException)
-            Dim Fault As FaultException(Of ServiceIris.SystemeIrisException) = ex
-            Console.WriteLine("Code:" & Fault.Detail.Code)
-            Console.WriteLine("Message:" & Fault.Detail.Message)
+            Console.WriteLine("Code:" & ex.Detail.Code)
+            Console.WriteLine("Message:" & ex.Detail.Message)
 
         Catch ex As Exception
-
-            Dim unegenerale As Exception = ex
-
-            Console.WriteLine(unegenerale.ToString())
+            Console.WriteLine(ex.ToString())
         End Try
     End Sub
 

@@ -94,8 +94,8 @@ Public Class ModulePrincipal
 
 
         If reservation.Precisions IsNot Nothing Then
-            For Each uneRPrecision In reservation.Precisions
-                Console.WriteLine("Précision: " & uneRPrecision.Nom)
+            For Each unePrecision In reservation.Precisions
+                Console.WriteLine("Précision: " & unePrecision.Nom)
             Next
         End If
 
@@ -242,12 +242,12 @@ Public Class ModulePrincipal
                                                                  listeIdentifiantInstallation As List(Of Integer)) As List(Of ServiceIris.Systeme)
         Dim listeSystemeFiltree As New List(Of ServiceIris.Systeme)
 
-        For Each uneInstance In listeSysteme
+        For Each unSysteme In listeSysteme
 
             ' Every system must have Installation set; otherwise this throws
             ' NullReferenceException.
-            If listeIdentifiantInstallation.Contains(uneInstance.Installation.Identifiant) Then
-                listeSystemeFiltree.Add(uneInstance)
+            If listeIdentifiantInstallation.Contains(unSysteme.Installation.Identifiant) Then
+                listeSystemeFiltree.Add(unSysteme)
             End If
 
         Next
